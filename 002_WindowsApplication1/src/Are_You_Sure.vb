@@ -1,0 +1,34 @@
+Public Class Are_You_Sure
+
+    ''' <summary>
+    ''' Cancelling the save dialog saves nothing, yet the main form still closes.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        MainForm.SaveFileDialog1.Filter = "RichTextFiles|*.rtf"
+        If MainForm.SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            MainForm.RichTextBox1.SaveFile(MainForm.SaveFileDialog1.FileName, RichTextBoxStreamType.RichText)
+        End If
+        MainForm.Show()
+        Me.Close()
+        MainForm.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' Discards the document and closes the main form without saving.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        MainForm.Close()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Closes only this prompt; the main form stays open.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+
+    End Sub
+
+End Class
