@@ -48,6 +48,12 @@ Public Class NewMenu
             If CheckBox13.Checked = True Then
                 Form1.NewMenuToolStripMenuItem.DropDownItems.Add(Form1.HelpTopicsToolStripMenuItem)
             End If
+            ' Mono's Add leaves a moved item on the menu bar too: take it off there and add it here again.
+            For Each item As ToolStripItem In Form1.NewMenuToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().ToArray()
+                Form1.MenuStrip1.Items.Remove(item)
+                Form1.NewMenuToolStripMenuItem.DropDownItems.Remove(item)
+                Form1.NewMenuToolStripMenuItem.DropDownItems.Add(item)
+            Next
             Form1.NewMenuToolStripMenuItem.Text = TextBox1.Text
             Form1.NewMenuToolStripMenuItem.Visible = True
             ' An empty name hides the menu again right after it was shown, and the dialog still
