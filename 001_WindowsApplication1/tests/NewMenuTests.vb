@@ -11,11 +11,10 @@ Public Class NewMenuTests
 
     <Fact>
     Sub StartOpensForm1WithItsCommands()
-        Dim browser As Global.WindowsApplication1.Form1 = Nothing
         Dim onBar As New List(Of String)
         Dim hidden = False
         WhenShown("*", Sub(f)
-                           browser = TryCast(f, Global.WindowsApplication1.Form1)
+                           Dim browser = TryCast(f, Global.WindowsApplication1.Form1)
                            onBar.AddRange(browser.MenuStrip1.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Name))
                            hidden = Not browser.NewMenuToolStripMenuItem.Visible
                            f.Close()
