@@ -7,6 +7,13 @@ Public Class NewMenu
         ' Only one custom menu can exist: once it is visible, this handler does nothing and the
         ' dialog stays open.
         If Form1.NewMenuToolStripMenuItem.Visible = False Then
+            ' An empty name moves nothing and leaves the menu hidden, and the dialog still closes.
+            If TextBox1.Text = "" Then
+                MsgBox("Please name the menu")
+                Form1.NewMenuToolStripMenuItem.Visible = False
+                Me.Close()
+                Exit Sub
+            End If
             ' Add moves each item out of its current menu into this one, so a ticked command
             ' leaves its original place; items appear in checkbox order, 1 to 13.
             If CheckBox1.Checked = True Then
@@ -56,12 +63,6 @@ Public Class NewMenu
             Next
             Form1.NewMenuToolStripMenuItem.Text = TextBox1.Text
             Form1.NewMenuToolStripMenuItem.Visible = True
-            ' An empty name hides the menu again right after it was shown, and the dialog still
-            ' closes.
-            If TextBox1.Text = "" Then
-                MsgBox("Please name the menu")
-                Form1.NewMenuToolStripMenuItem.Visible = False
-            End If
             Me.Close()
         End If
     End Sub

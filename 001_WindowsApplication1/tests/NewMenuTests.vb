@@ -64,9 +64,11 @@ Public Class NewMenuTests
                                         warned = f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Any(Function(field) Equals(field.GetValue(f), "Please name the menu"))
                                         f.Controls.OfType(Of Button)().First().PerformClick()
                                     End Sub)
+        dialog.CheckBox2.Checked = True
         dialog.Button1.PerformClick()
         Assert.True(warned)
         Assert.False(browser.NewMenuToolStripMenuItem.Visible)
+        Assert.Contains(browser.BackToolStripMenuItem, browser.MenuStrip1.Items.Cast(Of ToolStripItem)())
         Assert.True(dialog.IsDisposed)
 
         ' Once the menu is shown, Add changes nothing and the dialog stays open.

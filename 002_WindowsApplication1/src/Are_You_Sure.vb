@@ -1,13 +1,16 @@
 Public Class Are_You_Sure
 
     ''' <summary>
-    ''' Cancelling the save dialog saves nothing, yet the main form still closes.
+    ''' Saves the text as rich text, then closes the main form; cancelling the save dialog
+    ''' keeps the main form and this prompt open.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         MainForm.SaveFileDialog1.Filter = "RichTextFiles|*.rtf"
         If MainForm.SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             MainForm.RichTextBox1.SaveFile(MainForm.SaveFileDialog1.FileName, RichTextBoxStreamType.RichText)
+        Else
+            Exit Sub
         End If
         MainForm.Show()
         Me.Close()

@@ -111,12 +111,18 @@ Public Class MainFormTests
 
     <Fact>
     Sub OtherAnswersCloseWithoutSavingOrKeepTheEditor()
-        ' Yes, then cancelling the save dialog: nothing is saved, the editor still closes.
+        ' Yes, then cancelling the save dialog: nothing is saved, and the editor and prompt stay.
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rtf")
         Dim main = ShowMain()
+        main.SaveFileDialog1.FileName = file
         Dim prompt = OpenPrompt(main)
         AnswerSaveDialog("Cancel")
         prompt.Button1.PerformClick()
-        Assert.True(main.IsDisposed)
+        Assert.False(IO.File.Exists(file))
+        Assert.True(main.Visible)
+        Assert.True(prompt.Visible)
+        prompt.Close()
+        main.Close()
 
         ' No: the editor closes without a save dialog.
         main = ShowMain()
