@@ -10,7 +10,6 @@ Public Class NewMenu
             ' An empty name moves nothing and leaves the menu hidden, and the dialog still closes.
             If TextBox1.Text = "" Then
                 MsgBox("Please name the menu")
-                Form1.NewMenuToolStripMenuItem.Visible = False
                 Me.Close()
                 Exit Sub
             End If
